@@ -10,8 +10,8 @@ Public Class payrollDataSetTests
         Return New Object() {r.Emp_ID, r.Department, r.EmpName, r.Date_Of_Join, r.Address, r.BasicSal, r.Leave, r.DA, r.TA, r.HRA, r.PF, r.ITAX, r.COMM, r.Net_Salary}
     End Function
 
-    Friend Shared Function AllValues(ds As payrollDataSet) As List(Of Object())
-        Return ds.Empwise_payslip.Select(Function(r) Values(r)).ToList()
+    Friend Shared Function AllValues(table As payrollDataSet.Empwise_payslipDataTable) As List(Of Object())
+        Return table.Select(Function(r) Values(r)).ToList()
     End Function
 
     Friend Shared Function Sample() As payrollDataSet
@@ -101,7 +101,7 @@ Public Class payrollDataSetTests
             Sample().WriteXml(path, XmlWriteMode.WriteSchema)
             Dim back As New payrollDataSet()
             back.ReadXml(path)
-            Assert.Equal(AllValues(Sample()), AllValues(back))
+            Assert.Equal(AllValues(Sample().Empwise_payslip), AllValues(back.Empwise_payslip))
         Finally
             File.Delete(path)
         End Try
@@ -114,7 +114,7 @@ Public Class payrollDataSetTests
         Dim ds = Sample()
         ds.SchemaSerializationMode = mode
         Dim back = XmlSerializerRoundTrip(ds)
-        Assert.Equal(AllValues(ds), AllValues(back))
+        Assert.Equal(AllValues(ds.Empwise_payslip), AllValues(back.Empwise_payslip))
     End Sub
 
     <Fact>
@@ -136,10 +136,10 @@ Public Class payrollDataSetTests
         Dim ds = Sample()
         ds.SchemaSerializationMode = mode
         Dim back = BinaryRoundTrip(ds)
-        Assert.Equal(AllValues(ds), AllValues(back))
+        Assert.Equal(AllValues(ds.Empwise_payslip), AllValues(back.Empwise_payslip))
 
         Dim table = BinaryRoundTrip(ds.Empwise_payslip)
-        Assert.Equal(AllValues(ds), table.Select(Function(r) Values(r)).ToList())
+        Assert.Equal(AllValues(ds.Empwise_payslip), AllValues(table))
     End Sub
 
     <Fact>
@@ -150,9 +150,9 @@ Public Class payrollDataSetTests
         Assert.Equal(0, clone.Empwise_payslip.Count)
 
         Dim copy = Assert.IsType(Of payrollDataSet)(ds.Copy())
-        Assert.Equal(AllValues(ds), AllValues(copy))
+        Assert.Equal(AllValues(ds.Empwise_payslip), AllValues(copy.Empwise_payslip))
         Dim tableCopy = Assert.IsType(Of payrollDataSet.Empwise_payslipDataTable)(ds.Empwise_payslip.Copy())
-        Assert.Equal(AllValues(ds), tableCopy.Select(Function(r) Values(r)).ToList())
+        Assert.Equal(AllValues(ds.Empwise_payslip), AllValues(tableCopy))
 
         ds.Tables.Remove(ds.Empwise_payslip)
         Assert.Null(ds.Empwise_payslip)
